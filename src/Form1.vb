@@ -4,7 +4,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Label2_Click(sender As System.Object, e As System.EventArgs) Handles lblLN.Click
+    Private Sub lblLN_Click(sender As System.Object, e As System.EventArgs) Handles lblLN.Click
 
     End Sub
 
